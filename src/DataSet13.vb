@@ -1,0 +1,2 @@
+Partial Public Class DataSet13
+End Class

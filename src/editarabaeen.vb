@@ -1,0 +1,20 @@
+Public Class editarabaeen
+
+      Private Sub editarabaeen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Me.ArbaeenTableAdapter.Fill(Me.DataSet10.arbaeen)
+
+End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim msg As Integer
+        msg = MsgBox("آیا مطمعن هستید؟", MsgBoxStyle.YesNo + MsgBoxStyle.Information)
+        ' 6 means Yes was chosen.
+        If msg = 6 Then
+            ' The text boxes follow the selected grid row through their bindings, so empty or
+            ' non-numeric date text throws here.
+            Me.ArbaeenTableAdapter.DeleteQuery(hn.Text, Convert.ToDecimal(y.Text), Convert.ToDecimal(m.Text), Convert.ToDecimal(d.Text))
+            MsgBox("حذف شد")
+            Me.Close()
+        End If
+    End Sub
+End Class
