@@ -795,3 +795,33 @@ Public Class DataSet9
         End Property
     End Class
 End Class
+
+Namespace DataSet9TableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class ussrTableAdapter
+        Inherits Global.parastari.TableAdapterBase
+        
+        Public Overridable Overloads Function Fill(ByVal dataTable As DataSet9.ussrDataTable) As Integer
+            Return Me.FillTable(dataTable, "SELECT nid, n, ln, usr, pass, pid, hosp, partid FROM ussr")
+        End Function
+        
+        Public Overridable Overloads Function FillByusr(ByVal dataTable As DataSet9.ussrDataTable, ByVal usr As String, ByVal pass As String) As Integer
+            Return Me.FillTable(dataTable, "SELECT nid, n, ln, usr, pass, pid, hosp, partid FROM ussr WHERE usr = ? AND pass = ?", usr, pass)
+        End Function
+        
+        '''<summary>The number of users with this user name and password.</summary>
+        Public Overridable Function chkuser(ByVal usr As String, ByVal pass As String) As Integer
+            Return Me.Count("SELECT COUNT(*) FROM ussr WHERE usr = ? AND pass = ?", usr, pass)
+        End Function
+        
+        '''<summary>Sets the password of the user whose user name and old password match.</summary>
+        Public Overridable Function UpdateQuery(ByVal newpass As String, ByVal usr As String, ByVal pass As String) As Integer
+            Return Me.Execute("UPDATE ussr SET pass = ? WHERE usr = ? AND pass = ?", newpass, usr, pass)
+        End Function
+    End Class
+End Namespace

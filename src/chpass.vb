@@ -12,7 +12,7 @@ Public Class chpass
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim lp As Integer = Me.UssrTableAdapter.chkuser(usr.Text, pass.Text)
-        If lp > 1 Then
+        If lp > 0 Then
             If p1.Text = p2.Text Then
                 Me.UssrTableAdapter.UpdateQuery(p1.Text, usr.Text, pass.Text)
                 MsgBox("با موفقیت تغییر یافت")

@@ -134,6 +134,7 @@ Partial Class login
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.NidDataGridViewTextBoxColumn, Me.NDataGridViewTextBoxColumn, Me.LnDataGridViewTextBoxColumn, Me.UsrDataGridViewTextBoxColumn, Me.PassDataGridViewTextBoxColumn, Me.PidDataGridViewTextBoxColumn})
@@ -235,6 +236,7 @@ Partial Class login
         '
         'DataGridView2
         '
+        Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.AutoGenerateColumns = False
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.VerDataGridViewTextBoxColumn, Me.IdDataGridViewTextBoxColumn})

@@ -1,0 +1,36 @@
+#!/usr/bin/env bash
+# Readies this machine for parastari and then runs its tests (`bash run.sh test`) or starts it
+# (`bash run.sh start`): installs the Debian packages that are missing, starts MariaDB here, creates
+# the parastari database and its user from db/parastari.sql, and builds.
+set -euo pipefail
+cd "$(dirname "$0")"
+packages="mono-devel libmono-system-windows-forms4.0-cil libmono-system-data4.0-cil xvfb xauth mariadb-server"
+if ! dpkg -s $packages >/dev/null 2>&1; then
+    apt-get update -qq
+    DEBIAN_FRONTEND=noninteractive apt-get install -y -qq $packages >/dev/null
+fi
+if ! mysqladmin ping >/dev/null 2>&1; then
+    service mariadb start >/dev/null
+fi
+mysql <<'SQL'
+CREATE DATABASE IF NOT EXISTS parastari CHARACTER SET utf8mb4;
+CREATE USER IF NOT EXISTS 'parastari'@'localhost' IDENTIFIED BY 'parastari';
+GRANT ALL ON parastari.* TO 'parastari'@'localhost';
+SQL
+mysql parastari < db/parastari.sql
+case "${1:-test}" in
+test)
+    dotnet build tests/parastari.Tests.vbproj -nologo -v q
+    packages_dir=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
+    xvfb-run -a mono "$packages_dir/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
+        tests/bin/Debug/net48/parastari.Tests.dll -parallel none
+    ;;
+start)
+    dotnet build src/parastari.vbproj -nologo -v q
+    if [ -n "${DISPLAY:-}" ]; then
+        mono src/bin/Debug/net48/parastari.exe
+    else
+        xvfb-run -a mono src/bin/Debug/net48/parastari.exe
+    fi
+    ;;
+esac

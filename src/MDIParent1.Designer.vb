@@ -1,0 +1,130 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class MDIParent1
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.MenuStrip = New System.Windows.Forms.MenuStrip()
+        Me.chpassToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.admin = New System.Windows.Forms.Label()
+        Me.nnl = New System.Windows.Forms.Label()
+        Me.hosp = New System.Windows.Forms.Label()
+        Me.partid = New System.Windows.Forms.Label()
+        Me.MenuStrip.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'MenuStrip
+        '
+        Me.MenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.chpassToolStripMenuItem})
+        Me.MenuStrip.Location = New System.Drawing.Point(0, 0)
+        Me.MenuStrip.Name = "MenuStrip"
+        Me.MenuStrip.Size = New System.Drawing.Size(784, 24)
+        Me.MenuStrip.TabIndex = 0
+        '
+        'chpassToolStripMenuItem
+        '
+        Me.chpassToolStripMenuItem.Name = "chpassToolStripMenuItem"
+        Me.chpassToolStripMenuItem.Size = New System.Drawing.Size(90, 20)
+        Me.chpassToolStripMenuItem.Text = "تغییر کلمه عبور"
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Location = New System.Drawing.Point(572, 36)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(200, 230)
+        Me.GroupBox1.TabIndex = 1
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = "نرم افزار اطلاعات مدیریت پرستاری"
+        '
+        'Panel1
+        '
+        Me.Panel1.Controls.Add(Me.partid)
+        Me.Panel1.Controls.Add(Me.hosp)
+        Me.Panel1.Controls.Add(Me.nnl)
+        Me.Panel1.Controls.Add(Me.admin)
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.Panel1.Location = New System.Drawing.Point(0, 537)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(784, 24)
+        Me.Panel1.TabIndex = 2
+        '
+        'admin
+        '
+        Me.admin.Location = New System.Drawing.Point(672, 5)
+        Me.admin.Name = "admin"
+        Me.admin.Size = New System.Drawing.Size(100, 15)
+        Me.admin.TabIndex = 0
+        '
+        'nnl
+        '
+        Me.nnl.Location = New System.Drawing.Point(466, 5)
+        Me.nnl.Name = "nnl"
+        Me.nnl.Size = New System.Drawing.Size(200, 15)
+        Me.nnl.TabIndex = 1
+        '
+        'hosp
+        '
+        Me.hosp.Location = New System.Drawing.Point(260, 5)
+        Me.hosp.Name = "hosp"
+        Me.hosp.Size = New System.Drawing.Size(200, 15)
+        Me.hosp.TabIndex = 2
+        '
+        'partid
+        '
+        Me.partid.Location = New System.Drawing.Point(154, 5)
+        Me.partid.Name = "partid"
+        Me.partid.Size = New System.Drawing.Size(100, 15)
+        Me.partid.TabIndex = 3
+        '
+        'MDIParent1
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(784, 561)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.MenuStrip)
+        Me.IsMdiContainer = True
+        Me.MainMenuStrip = Me.MenuStrip
+        Me.Name = "MDIParent1"
+        Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.Text = "نرم افزار اطلاعات مدیریت پرستاری"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        Me.MenuStrip.ResumeLayout(False)
+        Me.MenuStrip.PerformLayout()
+        Me.Panel1.ResumeLayout(False)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents MenuStrip As System.Windows.Forms.MenuStrip
+    Friend WithEvents chpassToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents admin As System.Windows.Forms.Label
+    Friend WithEvents nnl As System.Windows.Forms.Label
+    Friend WithEvents hosp As System.Windows.Forms.Label
+    Friend WithEvents partid As System.Windows.Forms.Label
+
+End Class

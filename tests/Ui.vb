@@ -1,0 +1,79 @@
+Imports System.Reflection
+Imports System.Runtime.ExceptionServices
+Imports System.Threading
+Imports MySqlConnector
+
+''' <summary>
+''' Runs a test's steps as the program runs them: on a UI thread of its own, since the program's
+''' default form instances (login, MDIParent1, ...) belong to the thread that uses them.
+''' </summary>
+Module Ui
+
+    Sub Run(ByVal steps As Action)
+        Dim failure As ExceptionDispatchInfo = Nothing
+        Dim thread As New Thread(Sub()
+                                     Try
+                                         steps()
+                                     Catch ex As Exception
+                                         failure = ExceptionDispatchInfo.Capture(ex)
+                                     End Try
+                                     For Each form In Application.OpenForms.Cast(Of Form)().ToList()
+                                         form.Dispose()
+                                     Next
+                                 End Sub)
+        thread.SetApartmentState(ApartmentState.STA)
+        thread.Start()
+        thread.Join()
+        If failure IsNot Nothing Then failure.Throw()
+    End Sub
+
+    ''' <summary>
+    ''' Runs a step and answers each message box it opens with the next of the answers (OK once they
+    ''' run out); returns the texts the boxes showed.
+    ''' </summary>
+    Function Answering(ByVal steps As Action, ByVal ParamArray answers() As DialogResult) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim left As New Queue(Of DialogResult)(answers)
+        Dim textField = GetType(MessageBox).GetNestedType("MessageBoxForm", BindingFlags.NonPublic).GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Using timer As New System.Windows.Forms.Timer With {.Interval = 20}
+            AddHandler timer.Tick, Sub()
+                                       For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType() Is textField.DeclaringType AndAlso f.DialogResult = DialogResult.None).ToList()
+                                           texts.Add(CStr(textField.GetValue(box)))
+                                           box.DialogResult = If(left.Count > 0, left.Dequeue(), DialogResult.OK)
+                                       Next
+                                   End Sub
+            timer.Start()
+            steps()
+        End Using
+        Return texts
+    End Function
+
+    ''' <summary>
+    ''' Opens a modal form with the first step and, once a form of type T shows, runs the second on it
+    ''' inside the modal loop; the form is closed afterwards if it is still open.
+    ''' </summary>
+    Sub WithDialog(Of T As Form)(ByVal open As Action, ByVal use As Action(Of T))
+        Using timer As New System.Windows.Forms.Timer With {.Interval = 20}
+            AddHandler timer.Tick, Sub()
+                                       Dim dialog = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                                       If dialog Is Nothing Then Return
+                                       timer.Stop()
+                                       use(dialog)
+                                       If Not dialog.IsDisposed AndAlso dialog.Visible Then dialog.Close()
+                                   End Sub
+            timer.Start()
+            open()
+        End Using
+    End Sub
+
+    ''' <summary>Runs SQL against the program's own database, with values as ? parameters in order.</summary>
+    Function Sql(ByVal text As String, ByVal ParamArray values() As Object) As Object
+        Using connection As New MySqlConnection(parastari.My.MySettings.Default.parastariConnectionString), command As New MySqlCommand(text, connection)
+            For Each value In values
+                command.Parameters.Add(New MySqlParameter With {.Value = value})
+            Next
+            connection.Open()
+            Return command.ExecuteScalar()
+        End Using
+    End Function
+End Module
