@@ -547,3 +547,19 @@ Partial Public Class DataSet12
         End Property
     End Class
 End Class
+
+Namespace DataSet12TableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class PARTTYPTableAdapter
+        Inherits Global.parastari.TableAdapterBase
+        
+        Public Overridable Overloads Function Fill(ByVal dataTable As DataSet12.PARTTYPDataTable) As Integer
+            Return Me.FillTable(dataTable, "SELECT PTYP FROM PARTTYP")
+        End Function
+    End Class
+End Namespace

@@ -688,3 +688,48 @@ Partial Public Class DataSet2
         End Property
     End Class
 End Class
+
+Namespace DataSet2TableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class partTableAdapter
+        Inherits Global.parastari.TableAdapterBase
+        
+        Public Overridable Overloads Function Fill(ByVal dataTable As DataSet2.partDataTable) As Integer
+            Return Me.FillTable(dataTable, "SELECT pid, hn, pn, stat, ptyp FROM part")
+        End Function
+        
+        '''<summary>The wards of a hospital.</summary>
+        Public Overridable Overloads Function FillByhospname(ByVal dataTable As DataSet2.partDataTable, ByVal hn As String) As Integer
+            Return Me.FillTable(dataTable, "SELECT pid, hn, pn, stat, ptyp FROM part WHERE hn = ?", hn)
+        End Function
+        
+        '''<summary>The active wards of a hospital.</summary>
+        Public Overridable Overloads Function FillByhosnameandstat(ByVal dataTable As DataSet2.partDataTable, ByVal hn As String) As Integer
+            Return Me.FillTable(dataTable, "SELECT pid, hn, pn, stat, ptyp FROM part WHERE hn = ? AND stat = 'Active'", hn)
+        End Function
+        
+        '''<summary>The wards whose pid is either value.</summary>
+        Public Overridable Overloads Function FillBypid(ByVal dataTable As DataSet2.partDataTable, ByVal pid As String, ByVal partid As String) As Integer
+            Return Me.FillTable(dataTable, "SELECT pid, hn, pn, stat, ptyp FROM part WHERE pid = ? OR pid = ?", pid, partid)
+        End Function
+        
+        '''<summary>The next ward id: the largest numeric pid plus 1, or 1 when there is none.</summary>
+        Public Overridable Function makeid() As Integer
+            Return Me.Scalar("SELECT COALESCE(MAX(CAST(pid AS DECIMAL(18,0))), 0) + 1 FROM part WHERE pid REGEXP '^[0-9]+$'")
+        End Function
+        
+        Public Overridable Overloads Function Insert(ByVal pid As String, ByVal hn As String, ByVal pn As String, ByVal stat As String, ByVal ptyp As String) As Integer
+            Return Me.Execute("INSERT INTO part (pid, hn, pn, stat, ptyp) VALUES (?, ?, ?, ?, ?)", pid, hn, pn, stat, ptyp)
+        End Function
+        
+        '''<summary>Sets the stat of ward pn of hospital hn.</summary>
+        Public Overridable Function updateStat(ByVal stat As String, ByVal hn As String, ByVal pn As String) As Integer
+            Return Me.Execute("UPDATE part SET stat = ? WHERE hn = ? AND pn = ?", stat, hn, pn)
+        End Function
+    End Class
+End Namespace

@@ -816,7 +816,7 @@ Namespace DataSet9TableAdapters
         
         '''<summary>The number of users with this user name and password.</summary>
         Public Overridable Function chkuser(ByVal usr As String, ByVal pass As String) As Integer
-            Return Me.Count("SELECT COUNT(*) FROM ussr WHERE usr = ? AND pass = ?", usr, pass)
+            Return Me.Scalar("SELECT COUNT(*) FROM ussr WHERE usr = ? AND pass = ?", usr, pass)
         End Function
         
         '''<summary>Sets the password of the user whose user name and old password match.</summary>

@@ -25,6 +25,7 @@ Partial Class MDIParent1
         Me.MenuStrip = New System.Windows.Forms.MenuStrip()
         Me.chpassToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.addpartButton = New System.Windows.Forms.Button()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.admin = New System.Windows.Forms.Label()
         Me.nnl = New System.Windows.Forms.Label()
@@ -50,12 +51,22 @@ Partial Class MDIParent1
         '
         'GroupBox1
         '
+        Me.GroupBox1.Controls.Add(Me.addpartButton)
         Me.GroupBox1.Location = New System.Drawing.Point(572, 36)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(200, 230)
         Me.GroupBox1.TabIndex = 1
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "نرم افزار اطلاعات مدیریت پرستاری"
+        '
+        'addpartButton
+        '
+        Me.addpartButton.Location = New System.Drawing.Point(15, 25)
+        Me.addpartButton.Name = "addpartButton"
+        Me.addpartButton.Size = New System.Drawing.Size(170, 30)
+        Me.addpartButton.TabIndex = 0
+        Me.addpartButton.Text = "تعریف بخش"
+        Me.addpartButton.UseVisualStyleBackColor = True
         '
         'Panel1
         '
@@ -121,6 +132,7 @@ Partial Class MDIParent1
     Friend WithEvents MenuStrip As System.Windows.Forms.MenuStrip
     Friend WithEvents chpassToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents addpartButton As System.Windows.Forms.Button
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents admin As System.Windows.Forms.Label
     Friend WithEvents nnl As System.Windows.Forms.Label

@@ -1,7 +1,21 @@
 Public Class MDIParent1
 
+    ''' <summary>
+    ''' Hides GroupBox1 and opens the form as a child of this window; the form shows GroupBox1 again
+    ''' when it closes.
+    ''' </summary>
+    Private Sub ShowChild(ByVal child As Form)
+        GroupBox1.Visible = False
+        child.MdiParent = Me
+        child.Show()
+    End Sub
+
     Private Sub chpassToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chpassToolStripMenuItem.Click
         chpass.ShowDialog()
+    End Sub
+
+    Private Sub addpartButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addpartButton.Click
+        ShowChild(addpart)
     End Sub
 
     Private Sub MDIParent1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed

@@ -26,8 +26,8 @@ Public MustInherit Class TableAdapterBase
         Return Run(sql, values, Function(command) New MySqlDataAdapter(command).Fill(dataTable))
     End Function
 
-    ''' <summary>The value of a scalar COUNT(*) query.</summary>
-    Protected Function Count(ByVal sql As String, ByVal ParamArray values() As Object) As Integer
+    ''' <summary>The value of a scalar query: a COUNT(*) or the next id.</summary>
+    Protected Function Scalar(ByVal sql As String, ByVal ParamArray values() As Object) As Integer
         Return Run(sql, values, Function(command) Convert.ToInt32(command.ExecuteScalar()))
     End Function
 

@@ -66,6 +66,16 @@ Module Ui
         End Using
     End Sub
 
+    ''' <summary>Selects, as a click would, the first row of the grid that shows the value.</summary>
+    Sub Pick(ByVal grid As DataGridView, ByVal value As String)
+        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().SelectMany(Function(r) r.Cells.Cast(Of DataGridViewCell)()).First(Function(c) CStr(c.FormattedValue) = value)
+    End Sub
+
+    ''' <summary>The values one column of a grid shows, top to bottom.</summary>
+    Function Column(ByVal grid As DataGridView, ByVal index As Integer) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(index).FormattedValue)).ToArray()
+    End Function
+
     ''' <summary>Runs SQL against the program's own database, with values as ? parameters in order.</summary>
     Function Sql(ByVal text As String, ByVal ParamArray values() As Object) As Object
         Using connection As New MySqlConnection(parastari.My.MySettings.Default.parastariConnectionString), command As New MySqlCommand(text, connection)
