@@ -22,7 +22,13 @@ case "${1:-test}" in
 test)
     dotnet build tests/parastari.Tests.vbproj -nologo -v q
     packages_dir=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
-    xvfb-run -a mono "$packages_dir/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
+    # A display of its own: Xvfb writes its number once it takes connections.
+    display_file=$(mktemp)
+    Xvfb -displayfd 3 -screen 0 1280x1024x24 -nolisten tcp 3>"$display_file" 2>/dev/null &
+    xvfb=$!
+    trap 'kill $xvfb' EXIT
+    until [ -s "$display_file" ]; do sleep 0.1; done
+    DISPLAY=:$(cat "$display_file") mono "$packages_dir/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
         tests/bin/Debug/net48/parastari.Tests.dll -parallel none
     ;;
 start)

@@ -537,3 +537,19 @@ Public Class DataSet7
         End Property
     End Class
 End Class
+
+Namespace DataSet7TableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class esTableAdapter
+        Inherits Global.parastari.TableAdapterBase
+        
+        Public Overridable Overloads Function Fill(ByVal dataTable As DataSet7.esDataTable) As Integer
+            Return Me.FillTable(dataTable, "SELECT etyp FROM es")
+        End Function
+    End Class
+End Namespace

@@ -1420,3 +1420,47 @@ Partial Public Class DataSet8
         End Property
     End Class
 End Class
+
+Namespace DataSet8TableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class personTableAdapter
+        Inherits Global.parastari.TableAdapterBase
+        
+        Public Overridable Overloads Function Fill(ByVal dataTable As DataSet8.personDataTable) As Integer
+            Return Me.FillTable(dataTable, "SELECT nid, n, ln, mob, fn, tt, sh, md, resh, ta, phon, pcod, ag, se, et, de, jm, pos, jresh, pid, stat, endw, hn, ad FROM person")
+        End Function
+        
+        '''<summary>All staff.</summary>
+        Public Overridable Overloads Function FillByfull(ByVal dataTable As DataSet8.personDataTable) As Integer
+            Return Me.FillTable(dataTable, "SELECT nid, n, ln, mob, fn, tt, sh, md, resh, ta, phon, pcod, ag, se, et, de, jm, pos, jresh, pid, stat, endw, hn, ad FROM person")
+        End Function
+        
+        '''<summary>The staff of a hospital.</summary>
+        Public Overridable Overloads Function FillByhospname(ByVal dataTable As DataSet8.personDataTable, ByVal hn As String) As Integer
+            Return Me.FillTable(dataTable, "SELECT nid, n, ln, mob, fn, tt, sh, md, resh, ta, phon, pcod, ag, se, et, de, jm, pos, jresh, pid, stat, endw, hn, ad FROM person WHERE hn = ?", hn)
+        End Function
+        
+        '''<summary>The staff of one ward of a hospital.</summary>
+        Public Overridable Overloads Function FillByhospandpaid(ByVal dataTable As DataSet8.personDataTable, ByVal hn As String, ByVal pid As String) As Integer
+            Return Me.FillTable(dataTable, "SELECT nid, n, ln, mob, fn, tt, sh, md, resh, ta, phon, pcod, ag, se, et, de, jm, pos, jresh, pid, stat, endw, hn, ad FROM person WHERE hn = ? AND pid = ?", hn, pid)
+        End Function
+        
+        '''<summary>The number of rows of this national id in this ward.</summary>
+        Public Overridable Function chkforentery(ByVal nid As String, ByVal pid As String) As Integer
+            Return Me.Scalar("SELECT COUNT(*) FROM person WHERE nid = ? AND pid = ?", nid, pid)
+        End Function
+        
+        Public Overridable Function DeleteQuery(ByVal nid As String, ByVal pid As String) As Integer
+            Return Me.Execute("DELETE FROM person WHERE nid = ? AND pid = ?", nid, pid)
+        End Function
+        
+        Public Overridable Overloads Function Insert(ByVal nid As String, ByVal n As String, ByVal ln As String, ByVal mob As String, ByVal fn As String, ByVal tt As String, ByVal sh As String, ByVal md As String, ByVal resh As String, ByVal ta As String, ByVal phon As String, ByVal pcod As String, ByVal ad As String, ByVal ag As Decimal, ByVal se As String, ByVal et As String, ByVal de As String, ByVal jm As Decimal, ByVal pos As String, ByVal jresh As String, ByVal pid As String, ByVal stat As String, ByVal endw As String, ByVal hn As String) As Integer
+            Return Me.Execute("INSERT INTO person (nid, n, ln, mob, fn, tt, sh, md, resh, ta, phon, pcod, ad, ag, se, et, de, jm, pos, jresh, pid, stat, endw, hn) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", nid, n, ln, mob, fn, tt, sh, md, resh, ta, phon, pcod, ad, ag, se, et, de, jm, pos, jresh, pid, stat, endw, hn)
+        End Function
+    End Class
+End Namespace

@@ -25,6 +25,8 @@ Partial Class MDIParent1
         Me.MenuStrip = New System.Windows.Forms.MenuStrip()
         Me.chpassToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.personalreportButton = New System.Windows.Forms.Button()
+        Me.addpersonButton = New System.Windows.Forms.Button()
         Me.addpartButton = New System.Windows.Forms.Button()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.admin = New System.Windows.Forms.Label()
@@ -52,6 +54,8 @@ Partial Class MDIParent1
         'GroupBox1
         '
         Me.GroupBox1.Controls.Add(Me.addpartButton)
+        Me.GroupBox1.Controls.Add(Me.addpersonButton)
+        Me.GroupBox1.Controls.Add(Me.personalreportButton)
         Me.GroupBox1.Location = New System.Drawing.Point(572, 36)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(200, 230)
@@ -67,6 +71,24 @@ Partial Class MDIParent1
         Me.addpartButton.TabIndex = 0
         Me.addpartButton.Text = "تعریف بخش"
         Me.addpartButton.UseVisualStyleBackColor = True
+        '
+        'addpersonButton
+        '
+        Me.addpersonButton.Location = New System.Drawing.Point(15, 65)
+        Me.addpersonButton.Name = "addpersonButton"
+        Me.addpersonButton.Size = New System.Drawing.Size(170, 30)
+        Me.addpersonButton.TabIndex = 1
+        Me.addpersonButton.Text = "ثبت پرسنل"
+        Me.addpersonButton.UseVisualStyleBackColor = True
+        '
+        'personalreportButton
+        '
+        Me.personalreportButton.Location = New System.Drawing.Point(15, 185)
+        Me.personalreportButton.Name = "personalreportButton"
+        Me.personalreportButton.Size = New System.Drawing.Size(170, 30)
+        Me.personalreportButton.TabIndex = 4
+        Me.personalreportButton.Text = "گزارش پرسنل"
+        Me.personalreportButton.UseVisualStyleBackColor = True
         '
         'Panel1
         '
@@ -133,6 +155,8 @@ Partial Class MDIParent1
     Friend WithEvents chpassToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents addpartButton As System.Windows.Forms.Button
+    Friend WithEvents addpersonButton As System.Windows.Forms.Button
+    Friend WithEvents personalreportButton As System.Windows.Forms.Button
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents admin As System.Windows.Forms.Label
     Friend WithEvents nnl As System.Windows.Forms.Label

@@ -18,6 +18,14 @@ Public Class MDIParent1
         ShowChild(addpart)
     End Sub
 
+    Private Sub addpersonButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addpersonButton.Click
+        ShowChild(addperson)
+    End Sub
+
+    Private Sub personalreportButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles personalreportButton.Click
+        ShowChild(personalreport)
+    End Sub
+
     Private Sub MDIParent1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' The login form is the application's main form and stays hidden behind this window, so
         ' closing it here ends the program.

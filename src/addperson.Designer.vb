@@ -148,6 +148,7 @@ Partial Class addperson
         '
         'DataGridView2
         '
+        Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.AutoGenerateColumns = False
         Me.DataGridView2.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -182,6 +183,7 @@ Partial Class addperson
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.DataGridView1.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
@@ -838,6 +840,7 @@ Partial Class addperson
         '
         'DataGridView3
         '
+        Me.DataGridView3.AllowUserToAddRows = False
         Me.DataGridView3.AutoGenerateColumns = False
         Me.DataGridView3.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView3.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.NidDataGridViewTextBoxColumn, Me.NDataGridViewTextBoxColumn, Me.LnDataGridViewTextBoxColumn, Me.MobDataGridViewTextBoxColumn, Me.FnDataGridViewTextBoxColumn, Me.TtDataGridViewTextBoxColumn, Me.ShDataGridViewTextBoxColumn, Me.MdDataGridViewTextBoxColumn, Me.ReshDataGridViewTextBoxColumn, Me.TaDataGridViewTextBoxColumn, Me.PhonDataGridViewTextBoxColumn, Me.PcodDataGridViewTextBoxColumn, Me.AdDataGridViewTextBoxColumn, Me.AgDataGridViewTextBoxColumn, Me.SeDataGridViewTextBoxColumn, Me.EtDataGridViewTextBoxColumn, Me.DeDataGridViewTextBoxColumn, Me.JmDataGridViewTextBoxColumn, Me.PosDataGridViewTextBoxColumn, Me.JreshDataGridViewTextBoxColumn, Me.PidDataGridViewTextBoxColumn, Me.StatDataGridViewTextBoxColumn1, Me.EndwDataGridViewTextBoxColumn})
@@ -1057,6 +1060,7 @@ Partial Class addperson
         CType(Me.PartBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataSet2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.HospitalBindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.HospitalBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox2.ResumeLayout(False)
@@ -1072,7 +1076,6 @@ Partial Class addperson
         CType(Me.DataGridView3, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PersonBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataSet8, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.HospitalBindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -58,9 +58,9 @@ Public Class addperson
             Else
                 Dim ch As Integer = Me.PersonTableAdapter.chkforentery(nid.Text, pid.Text)
 
-                ' Only a count above 1 leads to the replace prompt; 0 or 1 takes the plain insert
-                ' path.
-                If ch > 1 Then
+                ' A count above 0 (this nid is already in this ward) leads to the replace prompt;
+                ' 0 takes the plain insert path.
+                If ch > 0 Then
 
                     Dim mye As Integer = MsgBox("برای این ماه قبلا اطلاعات وارد شده ایا میخواهید جایگزین شود؟", vbYesNo + vbQuestion)
                     If mye = vbYes Then

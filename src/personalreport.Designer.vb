@@ -53,6 +53,7 @@ Partial Class personalreport
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.NidDataGridViewTextBoxColumn, Me.NDataGridViewTextBoxColumn, Me.LnDataGridViewTextBoxColumn, Me.hn, Me.JmDataGridViewTextBoxColumn, Me.MdDataGridViewTextBoxColumn, Me.SeDataGridViewTextBoxColumn, Me.MobDataGridViewTextBoxColumn, Me.FnDataGridViewTextBoxColumn, Me.TtDataGridViewTextBoxColumn, Me.ReshDataGridViewTextBoxColumn, Me.TaDataGridViewTextBoxColumn, Me.AdDataGridViewTextBoxColumn, Me.AgDataGridViewTextBoxColumn, Me.EtDataGridViewTextBoxColumn, Me.DeDataGridViewTextBoxColumn, Me.PosDataGridViewTextBoxColumn, Me.JreshDataGridViewTextBoxColumn, Me.PidDataGridViewTextBoxColumn})

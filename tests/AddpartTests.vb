@@ -15,12 +15,7 @@ Public Class AddpartTests
 
     ''' <summary>Opens addpart from the main window's button, as a user would, on the hospital Sina.</summary>
     Private Shared Function OpenOnSina() As parastari.addpart
-        Dim main = parastari.My.MyProject.Forms.MDIParent1
-        main.Show()
-        main.addpartButton.PerformClick()
-        Assert.False(main.GroupBox1.Visible)
-        Dim form = Application.OpenForms.OfType(Of parastari.addpart)().Single()
-        Assert.Same(main, form.MdiParent)
+        Dim form = OpenChild(Of parastari.addpart)(parastari.My.MyProject.Forms.MDIParent1.addpartButton)
         Pick(form.DataGridView1, "Sina")
         Return form
     End Function

@@ -66,6 +66,32 @@ Module Ui
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Logs in through the login form, as the program starts; returns the texts of the message boxes.
+    ''' The users: admin (every hospital), razi (administrator of Razi), nurse (ward 5 of Sina).
+    ''' </summary>
+    Function LogIn(ByVal usr As String, ByVal pass As String) As List(Of String)
+        Sql("DELETE FROM ussr")
+        Sql("INSERT INTO ussr (nid, n, ln, usr, pass, pid, hosp, partid) VALUES ('1', 'Ali', 'Karimi', 'admin', 'admin', 'admin', 'admin', ''), " &
+            "('2', 'Reza', 'Razavi', 'razi', 'pw', 'admin', 'Razi', ''), ('10', 'Sara', 'Ahmadi', 'nurse', 'pw', '12', 'Sina', '5')")
+        Dim form = parastari.My.MyProject.Forms.login
+        form.Show()
+        form.UsernameTextBox.Text = usr
+        form.PasswordTextBox.Text = pass
+        Return Answering(Sub() form.OK.PerformClick())
+    End Function
+
+    ''' <summary>Opens a form from a button of the main window's GroupBox1 and returns it.</summary>
+    Function OpenChild(Of T As Form)(ByVal button As Button) As T
+        Dim main = parastari.My.MyProject.Forms.MDIParent1
+        main.Show()
+        button.PerformClick()
+        Assert.False(main.GroupBox1.Visible)
+        Dim form = Application.OpenForms.OfType(Of T)().Single()
+        Assert.Same(main, form.MdiParent)
+        Return form
+    End Function
+
     ''' <summary>Selects, as a click would, the first row of the grid that shows the value.</summary>
     Sub Pick(ByVal grid As DataGridView, ByVal value As String)
         grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().SelectMany(Function(r) r.Cells.Cast(Of DataGridViewCell)()).First(Function(c) CStr(c.FormattedValue) = value)

@@ -1,0 +1,75 @@
+Public Class StaffTests
+
+    Private Const Sure As String = "آیا مطمعن هستید"
+    Private Const Saved As String = "اطلاعات ثبت شد"
+
+    Public Sub New()
+        Sql("DELETE FROM hospital")
+        Sql("DELETE FROM part")
+        Sql("DELETE FROM person")
+        Sql("DELETE FROM es")
+        Sql("DELETE FROM resh")
+        Sql("DELETE FROM tt")
+        Sql("INSERT INTO hospital (hn, typ) VALUES ('Razi', 'general'), ('Sina', 'general')")
+        Sql("INSERT INTO part (pid, hn, pn, stat, ptyp) VALUES ('3', 'Razi', 'ER', 'Active', 'General'), ('5', 'Sina', 'ICU', 'Active', 'ICU'), ('6', 'Sina', 'Lab', 'Deactive', 'General')")
+        Sql("INSERT INTO es (etyp) VALUES ('formal')")
+        Sql("INSERT INTO resh (rsh) VALUES ('nursing')")
+        Sql("INSERT INTO tt (ttyp) VALUES ('BSc')")
+    End Sub
+
+    ''' <summary>Registers a staff member in ward ICU of Sina as the administrator of every hospital.</summary>
+    Private Shared Function Register(ByVal nid As String, ByVal n As String, ByVal ParamArray answers() As DialogResult) As List(Of String)
+        Dim form = OpenChild(Of parastari.addperson)(parastari.My.MyProject.Forms.MDIParent1.addpersonButton)
+        Pick(form.DataGridView1, "Sina")
+        Assert.Equal({"ICU"}, Column(form.DataGridView2, 0))
+        Pick(form.DataGridView2, "ICU")
+        form.nid.Text = nid
+        form.n.Text = n
+        form.ln.Text = "Ahmadi"
+        form.mob.Text = "0912"
+        form.fn.Text = "Hasan"
+        form.se.SelectedIndex = 1
+        form.jm.Text = "12"
+        form.ag.Text = "30"
+        Return Answering(Sub() form.Button1.PerformClick(), answers)
+    End Function
+
+    <Fact>
+    Public Sub RegisteringSavesOneRowAndRegisteringAgainReplacesIt()
+        Ui.Run(Sub()
+                   Assert.Empty(LogIn("admin", "admin"))
+                   Assert.Equal({Sure, Saved}, Register("111", "Sara", DialogResult.Yes))
+                   Assert.True(parastari.My.MyProject.Forms.MDIParent1.GroupBox1.Visible)
+                   Assert.Equal("5|Sina|Sara|formal|30|12|Active|-", Sql("SELECT CONCAT_WS('|', pid, hn, n, et, ag, jm, stat, endw) FROM person"))
+                   Assert.Equal({"برای این ماه قبلا اطلاعات وارد شده ایا میخواهید جایگزین شود؟", Saved}, Register("111", "Zahra", DialogResult.Yes))
+               End Sub)
+        Assert.Equal("Zahra", Sql("SELECT GROUP_CONCAT(n) FROM person"))
+    End Sub
+
+    <Fact>
+    Public Sub AnEmptyRequiredFieldSavesNothing()
+        Ui.Run(Sub()
+                   Assert.Empty(LogIn("admin", "admin"))
+                   Assert.Equal({"لطفا اطلاعات را تکمیل کنید"}, Register("111", ""))
+               End Sub)
+        Assert.Equal(0L, Sql("SELECT COUNT(*) FROM person"))
+    End Sub
+
+    ''' <summary>The national ids the staff report lists for a user.</summary>
+    Private Shared Function Report(ByVal usr As String, ByVal pass As String) As String()
+        Dim listed As String() = Nothing
+        Ui.Run(Sub()
+                   Assert.Empty(LogIn(usr, pass))
+                   listed = Column(OpenChild(Of parastari.personalreport)(parastari.My.MyProject.Forms.MDIParent1.personalreportButton).DataGridView1, 0)
+               End Sub)
+        Return listed
+    End Function
+
+    <Fact>
+    Public Sub StaffReportShowsWhatTheUserMaySee()
+        Sql("INSERT INTO person (nid, n, pid, hn) VALUES ('1', 'a', '5', 'Sina'), ('2', 'b', '6', 'Sina'), ('3', 'c', '3', 'Razi')")
+        Assert.Equal({"1", "2", "3"}, Report("admin", "admin"))
+        Assert.Equal({"3"}, Report("razi", "pw"))
+        Assert.Equal({"1"}, Report("nurse", "pw"))
+    End Sub
+End Class
