@@ -1044,3 +1044,47 @@ Public Class DataSet3
         End Property
     End Class
 End Class
+
+Namespace DataSet3TableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class partdataTableAdapter
+        Inherits Global.parastari.TableAdapterBase
+        
+        Public Overridable Overloads Function Fill(ByVal dataTable As DataSet3.partdataDataTable) As Integer
+            Return Me.FillTable(dataTable, "SELECT pid, y, m, tf, tm, zm, gm, pc, hpc, tsayer, tmoj, tsor, toper, tlaber, hn FROM partdata")
+        End Function
+        
+        '''<summary>The rows of a ward.</summary>
+        Public Overridable Overloads Function FillBypart(ByVal dataTable As DataSet3.partdataDataTable, ByVal pid As String) As Integer
+            Return Me.FillTable(dataTable, "SELECT pid, y, m, tf, tm, zm, gm, pc, hpc, tsayer, tmoj, tsor, toper, tlaber, hn FROM partdata WHERE pid = ?", pid)
+        End Function
+        
+        '''<summary>The rows of a hospital.</summary>
+        Public Overridable Overloads Function FillByhospname(ByVal dataTable As DataSet3.partdataDataTable, ByVal hn As String) As Integer
+            Return Me.FillTable(dataTable, "SELECT pid, y, m, tf, tm, zm, gm, pc, hpc, tsayer, tmoj, tsor, toper, tlaber, hn FROM partdata WHERE hn = ?", hn)
+        End Function
+        
+        '''<summary>The rows of one ward of a hospital.</summary>
+        Public Overridable Overloads Function FillByhospandpid(ByVal dataTable As DataSet3.partdataDataTable, ByVal hn As String, ByVal pid As String) As Integer
+            Return Me.FillTable(dataTable, "SELECT pid, y, m, tf, tm, zm, gm, pc, hpc, tsayer, tmoj, tsor, toper, tlaber, hn FROM partdata WHERE hn = ? AND pid = ?", hn, pid)
+        End Function
+        
+        '''<summary>The number of rows of a ward for a year and month.</summary>
+        Public Overridable Function chkforrepeat(ByVal pid As String, ByVal y As Decimal, ByVal m As Decimal) As Integer
+            Return Me.Scalar("SELECT COUNT(*) FROM partdata WHERE pid = ? AND y = ? AND m = ?", pid, y, m)
+        End Function
+        
+        Public Overridable Function DeleteQuery(ByVal pid As String, ByVal y As Decimal, ByVal m As Decimal) As Integer
+            Return Me.Execute("DELETE FROM partdata WHERE pid = ? AND y = ? AND m = ?", pid, y, m)
+        End Function
+        
+        Public Overridable Overloads Function Insert(ByVal pid As String, ByVal y As Decimal, ByVal m As Decimal, ByVal tf As Decimal, ByVal tm As Decimal, ByVal zm As Decimal, ByVal gm As Decimal, ByVal pc As Decimal, ByVal hpc As Decimal, ByVal tsayer As Decimal, ByVal tmoj As Decimal, ByVal tsor As Decimal, ByVal toper As Decimal, ByVal tlaber As Decimal, ByVal hn As String) As Integer
+            Return Me.Execute("INSERT INTO partdata (pid, y, m, tf, tm, zm, gm, pc, hpc, tsayer, tmoj, tsor, toper, tlaber, hn) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", pid, y, m, tf, tm, zm, gm, pc, hpc, tsayer, tmoj, tsor, toper, tlaber, hn)
+        End Function
+    End Class
+End Namespace

@@ -25,6 +25,8 @@ Partial Class MDIParent1
         Me.MenuStrip = New System.Windows.Forms.MenuStrip()
         Me.chpassToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.datareportButton = New System.Windows.Forms.Button()
+        Me.addmdataButton = New System.Windows.Forms.Button()
         Me.personalreportButton = New System.Windows.Forms.Button()
         Me.addpersonButton = New System.Windows.Forms.Button()
         Me.addpartButton = New System.Windows.Forms.Button()
@@ -56,6 +58,8 @@ Partial Class MDIParent1
         Me.GroupBox1.Controls.Add(Me.addpartButton)
         Me.GroupBox1.Controls.Add(Me.addpersonButton)
         Me.GroupBox1.Controls.Add(Me.personalreportButton)
+        Me.GroupBox1.Controls.Add(Me.addmdataButton)
+        Me.GroupBox1.Controls.Add(Me.datareportButton)
         Me.GroupBox1.Location = New System.Drawing.Point(572, 36)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(200, 230)
@@ -89,6 +93,24 @@ Partial Class MDIParent1
         Me.personalreportButton.TabIndex = 4
         Me.personalreportButton.Text = "گزارش پرسنل"
         Me.personalreportButton.UseVisualStyleBackColor = True
+        '
+        'addmdataButton
+        '
+        Me.addmdataButton.Location = New System.Drawing.Point(15, 105)
+        Me.addmdataButton.Name = "addmdataButton"
+        Me.addmdataButton.Size = New System.Drawing.Size(170, 30)
+        Me.addmdataButton.TabIndex = 2
+        Me.addmdataButton.Text = "ثبت آمار ماهانه"
+        Me.addmdataButton.UseVisualStyleBackColor = True
+        '
+        'datareportButton
+        '
+        Me.datareportButton.Location = New System.Drawing.Point(15, 145)
+        Me.datareportButton.Name = "datareportButton"
+        Me.datareportButton.Size = New System.Drawing.Size(170, 30)
+        Me.datareportButton.TabIndex = 3
+        Me.datareportButton.Text = "گزارش آمار"
+        Me.datareportButton.UseVisualStyleBackColor = True
         '
         'Panel1
         '
@@ -157,6 +179,8 @@ Partial Class MDIParent1
     Friend WithEvents addpartButton As System.Windows.Forms.Button
     Friend WithEvents addpersonButton As System.Windows.Forms.Button
     Friend WithEvents personalreportButton As System.Windows.Forms.Button
+    Friend WithEvents addmdataButton As System.Windows.Forms.Button
+    Friend WithEvents datareportButton As System.Windows.Forms.Button
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents admin As System.Windows.Forms.Label
     Friend WithEvents nnl As System.Windows.Forms.Label

@@ -26,6 +26,14 @@ Public Class MDIParent1
         ShowChild(personalreport)
     End Sub
 
+    Private Sub addmdataButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addmdataButton.Click
+        ShowChild(addmdata)
+    End Sub
+
+    Private Sub datareportButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles datareportButton.Click
+        ShowChild(datareport)
+    End Sub
+
     Private Sub MDIParent1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' The login form is the application's main form and stays hidden behind this window, so
         ' closing it here ends the program.

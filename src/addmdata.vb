@@ -70,7 +70,7 @@ Public Class addmdata
                 rep = PartdataTableAdapter.chkforrepeat(pid.Text, Convert.ToDecimal(y.Text), Convert.ToDecimal(m.Text))
 
 
-                If rep > 1 Then
+                If rep > 0 Then
                     res = MsgBox("برای این ماه قبلا اطلاعات وارد شده ایا میخواهید جایگزین شود؟", MsgBoxStyle.YesNo + MsgBoxStyle.Question)
                     If res = 6 Then
                         ' Deleting this ward's rows for the year and month first leaves only the

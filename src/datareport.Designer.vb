@@ -49,6 +49,7 @@ Partial Class datareport
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.HnDataGridViewTextBoxColumn, Me.PidDataGridViewTextBoxColumn, Me.YDataGridViewTextBoxColumn, Me.MDataGridViewTextBoxColumn, Me.TfDataGridViewTextBoxColumn, Me.TmDataGridViewTextBoxColumn, Me.ZmDataGridViewTextBoxColumn, Me.GmDataGridViewTextBoxColumn, Me.PcDataGridViewTextBoxColumn, Me.HpcDataGridViewTextBoxColumn, Me.TsayerDataGridViewTextBoxColumn, Me.TmojDataGridViewTextBoxColumn, Me.TsorDataGridViewTextBoxColumn, Me.ToperDataGridViewTextBoxColumn, Me.TlaberDataGridViewTextBoxColumn})
