@@ -1790,3 +1790,32 @@ Public Class DataSet10
         End Property
     End Class
 End Class
+
+Namespace DataSet10TableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class arbaeenTableAdapter
+        Inherits Global.parastari.TableAdapterBase
+        
+        Public Overridable Overloads Function Fill(ByVal dataTable As DataSet10.arbaeenDataTable) As Integer
+            Return Me.FillTable(dataTable, "SELECT hn, y, m, d, men, women, sums, ir, kh, sumn, pd, pb, ps, pt, ccu, icu, op, ez, zo, dt, fot, sumf, tr, mf, h, zz, tnfs, sy, sume, regtim, usr FROM arbaeen")
+        End Function
+        
+        '''<summary>The number of records of a hospital for a day.</summary>
+        Public Overridable Function daychk(ByVal hn As String, ByVal y As Decimal, ByVal m As Decimal, ByVal d As Decimal) As Integer
+            Return Me.Scalar("SELECT COUNT(*) FROM arbaeen WHERE hn = ? AND y = ? AND m = ? AND d = ?", hn, y, m, d)
+        End Function
+        
+        Public Overridable Function DeleteQuery(ByVal hn As String, ByVal y As Decimal, ByVal m As Decimal, ByVal d As Decimal) As Integer
+            Return Me.Execute("DELETE FROM arbaeen WHERE hn = ? AND y = ? AND m = ? AND d = ?", hn, y, m, d)
+        End Function
+        
+        Public Overridable Overloads Function Insert(ByVal hn As String, ByVal y As Decimal, ByVal m As Decimal, ByVal d As Decimal, ByVal men As Decimal, ByVal women As Decimal, ByVal sums As Decimal, ByVal ir As Decimal, ByVal kh As Decimal, ByVal sumn As Decimal, ByVal pd As Decimal, ByVal pb As Decimal, ByVal ps As Decimal, ByVal pt As Decimal, ByVal ccu As Decimal, ByVal icu As Decimal, ByVal op As Decimal, ByVal ez As Decimal, ByVal zo As Decimal, ByVal dt As Decimal, ByVal fot As Decimal, ByVal sumf As Decimal, ByVal tr As Decimal, ByVal mf As Decimal, ByVal h As Decimal, ByVal zz As Decimal, ByVal tnfs As Decimal, ByVal sy As Decimal, ByVal sume As Decimal, ByVal regtim As String, ByVal usr As String) As Integer
+            Return Me.Execute("INSERT INTO arbaeen (hn, y, m, d, men, women, sums, ir, kh, sumn, pd, pb, ps, pt, ccu, icu, op, ez, zo, dt, fot, sumf, tr, mf, h, zz, tnfs, sy, sume, regtim, usr) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", hn, y, m, d, men, women, sums, ir, kh, sumn, pd, pb, ps, pt, ccu, icu, op, ez, zo, dt, fot, sumf, tr, mf, h, zz, tnfs, sy, sume, regtim, usr)
+        End Function
+    End Class
+End Namespace

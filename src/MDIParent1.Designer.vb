@@ -24,6 +24,8 @@ Partial Class MDIParent1
     Private Sub InitializeComponent()
         Me.MenuStrip = New System.Windows.Forms.MenuStrip()
         Me.chpassToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.editarabaeenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.addarbaeendataToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.datareportButton = New System.Windows.Forms.Button()
         Me.addmdataButton = New System.Windows.Forms.Button()
@@ -41,7 +43,7 @@ Partial Class MDIParent1
         '
         'MenuStrip
         '
-        Me.MenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.chpassToolStripMenuItem})
+        Me.MenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.addarbaeendataToolStripMenuItem, Me.editarabaeenToolStripMenuItem, Me.chpassToolStripMenuItem})
         Me.MenuStrip.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip.Name = "MenuStrip"
         Me.MenuStrip.Size = New System.Drawing.Size(784, 24)
@@ -52,6 +54,18 @@ Partial Class MDIParent1
         Me.chpassToolStripMenuItem.Name = "chpassToolStripMenuItem"
         Me.chpassToolStripMenuItem.Size = New System.Drawing.Size(90, 20)
         Me.chpassToolStripMenuItem.Text = "تغییر کلمه عبور"
+        '
+        'addarbaeendataToolStripMenuItem
+        '
+        Me.addarbaeendataToolStripMenuItem.Name = "addarbaeendataToolStripMenuItem"
+        Me.addarbaeendataToolStripMenuItem.Size = New System.Drawing.Size(90, 20)
+        Me.addarbaeendataToolStripMenuItem.Text = "ثبت آمار اربعین"
+        '
+        'editarabaeenToolStripMenuItem
+        '
+        Me.editarabaeenToolStripMenuItem.Name = "editarabaeenToolStripMenuItem"
+        Me.editarabaeenToolStripMenuItem.Size = New System.Drawing.Size(90, 20)
+        Me.editarabaeenToolStripMenuItem.Text = "حذف آمار اربعین"
         '
         'GroupBox1
         '
@@ -175,6 +189,8 @@ Partial Class MDIParent1
     End Sub
     Friend WithEvents MenuStrip As System.Windows.Forms.MenuStrip
     Friend WithEvents chpassToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents addarbaeendataToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents editarabaeenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents addpartButton As System.Windows.Forms.Button
     Friend WithEvents addpersonButton As System.Windows.Forms.Button

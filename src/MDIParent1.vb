@@ -34,6 +34,14 @@ Public Class MDIParent1
         ShowChild(datareport)
     End Sub
 
+    Private Sub addarbaeendataToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addarbaeendataToolStripMenuItem.Click
+        addarbaeendata.ShowDialog()
+    End Sub
+
+    Private Sub editarabaeenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles editarabaeenToolStripMenuItem.Click
+        editarabaeen.ShowDialog()
+    End Sub
+
     Private Sub MDIParent1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' The login form is the application's main form and stays hidden behind this window, so
         ' closing it here ends the program.

@@ -189,6 +189,7 @@ Partial Class addarbaeendata
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.DataGridView1.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
@@ -937,6 +938,7 @@ Partial Class addarbaeendata
         '
         'DataGridView2
         '
+        Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.AutoGenerateColumns = False
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.HnDataGridViewTextBoxColumn1, Me.YDataGridViewTextBoxColumn, Me.MDataGridViewTextBoxColumn, Me.DDataGridViewTextBoxColumn, Me.MenDataGridViewTextBoxColumn, Me.WomenDataGridViewTextBoxColumn, Me.SumsDataGridViewTextBoxColumn, Me.IrDataGridViewTextBoxColumn, Me.KhDataGridViewTextBoxColumn, Me.SumnDataGridViewTextBoxColumn, Me.PdDataGridViewTextBoxColumn, Me.PbDataGridViewTextBoxColumn, Me.PsDataGridViewTextBoxColumn, Me.PtDataGridViewTextBoxColumn, Me.CcuDataGridViewTextBoxColumn, Me.IcuDataGridViewTextBoxColumn, Me.OpDataGridViewTextBoxColumn, Me.EzDataGridViewTextBoxColumn, Me.ZoDataGridViewTextBoxColumn, Me.DtDataGridViewTextBoxColumn, Me.FotDataGridViewTextBoxColumn, Me.SumfDataGridViewTextBoxColumn, Me.TrDataGridViewTextBoxColumn, Me.MfDataGridViewTextBoxColumn, Me.HDataGridViewTextBoxColumn, Me.ZzDataGridViewTextBoxColumn, Me.TnfsDataGridViewTextBoxColumn, Me.SyDataGridViewTextBoxColumn, Me.SumeDataGridViewTextBoxColumn, Me.RegtimDataGridViewTextBoxColumn, Me.UsrDataGridViewTextBoxColumn})

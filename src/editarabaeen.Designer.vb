@@ -70,6 +70,7 @@ Partial Class editarabaeen
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.HnDataGridViewTextBoxColumn, Me.YDataGridViewTextBoxColumn, Me.MDataGridViewTextBoxColumn, Me.DDataGridViewTextBoxColumn, Me.MenDataGridViewTextBoxColumn, Me.WomenDataGridViewTextBoxColumn, Me.SumsDataGridViewTextBoxColumn, Me.IrDataGridViewTextBoxColumn, Me.KhDataGridViewTextBoxColumn, Me.SumnDataGridViewTextBoxColumn, Me.PdDataGridViewTextBoxColumn, Me.PbDataGridViewTextBoxColumn, Me.PsDataGridViewTextBoxColumn, Me.PtDataGridViewTextBoxColumn, Me.CcuDataGridViewTextBoxColumn, Me.IcuDataGridViewTextBoxColumn, Me.OpDataGridViewTextBoxColumn, Me.EzDataGridViewTextBoxColumn, Me.ZoDataGridViewTextBoxColumn, Me.DtDataGridViewTextBoxColumn, Me.FotDataGridViewTextBoxColumn, Me.SumfDataGridViewTextBoxColumn, Me.TrDataGridViewTextBoxColumn, Me.MfDataGridViewTextBoxColumn, Me.HDataGridViewTextBoxColumn, Me.ZzDataGridViewTextBoxColumn, Me.TnfsDataGridViewTextBoxColumn, Me.SyDataGridViewTextBoxColumn, Me.SumeDataGridViewTextBoxColumn, Me.RegtimDataGridViewTextBoxColumn, Me.UsrDataGridViewTextBoxColumn})
