@@ -792,3 +792,23 @@ Partial Public Class DataSet13
         End Property
     End Class
 End Class
+
+Namespace DataSet13TableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class homecareTableAdapter
+        Inherits Global.parastari.TableAdapterBase
+        
+        Public Overridable Overloads Function Fill(ByVal dataTable As DataSet13.homecareDataTable) As Integer
+            Return Me.FillTable(dataTable, "SELECT d, m, y, pn, doc, ta, usr, tel FROM homecare")
+        End Function
+        
+        Public Overridable Overloads Function Insert(ByVal d As Decimal, ByVal m As Decimal, ByVal y As Decimal, ByVal pn As String, ByVal doc As String, ByVal ta As String, ByVal usr As String, ByVal tel As String) As Integer
+            Return Me.Execute("INSERT INTO homecare (d, m, y, pn, doc, ta, usr, tel) VALUES (?, ?, ?, ?, ?, ?, ?, ?)", d, m, y, pn, doc, ta, usr, tel)
+        End Function
+    End Class
+End Namespace

@@ -792,3 +792,23 @@ Public Class DataSet14
         End Property
     End Class
 End Class
+
+Namespace DataSet14TableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class bohranTableAdapter
+        Inherits Global.parastari.TableAdapterBase
+        
+        Public Overridable Overloads Function Fill(ByVal dataTable As DataSet14.bohranDataTable) As Integer
+            Return Me.FillTable(dataTable, "SELECT bmaj, bmin, rep, d, m, y, hn, usr FROM bohran")
+        End Function
+        
+        Public Overridable Overloads Function Insert(ByVal bmaj As String, ByVal bmin As String, ByVal rep As String, ByVal d As Decimal, ByVal m As Decimal, ByVal y As Decimal, ByVal hn As String, ByVal usr As String) As Integer
+            Return Me.Execute("INSERT INTO bohran (bmaj, bmin, rep, d, m, y, hn, usr) VALUES (?, ?, ?, ?, ?, ?, ?, ?)", bmaj, bmin, rep, d, m, y, hn, usr)
+        End Function
+    End Class
+End Namespace

@@ -24,6 +24,8 @@ Partial Class MDIParent1
     Private Sub InitializeComponent()
         Me.MenuStrip = New System.Windows.Forms.MenuStrip()
         Me.chpassToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.bohranToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.addhomecareToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.editarabaeenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.addarbaeendataToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
@@ -43,7 +45,7 @@ Partial Class MDIParent1
         '
         'MenuStrip
         '
-        Me.MenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.addarbaeendataToolStripMenuItem, Me.editarabaeenToolStripMenuItem, Me.chpassToolStripMenuItem})
+        Me.MenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.addarbaeendataToolStripMenuItem, Me.editarabaeenToolStripMenuItem, Me.addhomecareToolStripMenuItem, Me.bohranToolStripMenuItem, Me.chpassToolStripMenuItem})
         Me.MenuStrip.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip.Name = "MenuStrip"
         Me.MenuStrip.Size = New System.Drawing.Size(784, 24)
@@ -66,6 +68,18 @@ Partial Class MDIParent1
         Me.editarabaeenToolStripMenuItem.Name = "editarabaeenToolStripMenuItem"
         Me.editarabaeenToolStripMenuItem.Size = New System.Drawing.Size(90, 20)
         Me.editarabaeenToolStripMenuItem.Text = "حذف آمار اربعین"
+        '
+        'addhomecareToolStripMenuItem
+        '
+        Me.addhomecareToolStripMenuItem.Name = "addhomecareToolStripMenuItem"
+        Me.addhomecareToolStripMenuItem.Size = New System.Drawing.Size(90, 20)
+        Me.addhomecareToolStripMenuItem.Text = "ثبت مراقبت در منزل"
+        '
+        'bohranToolStripMenuItem
+        '
+        Me.bohranToolStripMenuItem.Name = "bohranToolStripMenuItem"
+        Me.bohranToolStripMenuItem.Size = New System.Drawing.Size(90, 20)
+        Me.bohranToolStripMenuItem.Text = "گزارش بحران"
         '
         'GroupBox1
         '
@@ -191,6 +205,8 @@ Partial Class MDIParent1
     Friend WithEvents chpassToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents addarbaeendataToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents editarabaeenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents addhomecareToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents bohranToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents addpartButton As System.Windows.Forms.Button
     Friend WithEvents addpersonButton As System.Windows.Forms.Button

@@ -42,6 +42,14 @@ Public Class MDIParent1
         editarabaeen.ShowDialog()
     End Sub
 
+    Private Sub addhomecareToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addhomecareToolStripMenuItem.Click
+        addhomecare.ShowDialog()
+    End Sub
+
+    Private Sub bohranToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bohranToolStripMenuItem.Click
+        bohran.ShowDialog()
+    End Sub
+
     Private Sub MDIParent1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' The login form is the application's main form and stays hidden behind this window, so
         ' closing it here ends the program.
