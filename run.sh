@@ -22,9 +22,10 @@ case "${1:-test}" in
 test)
     dotnet build tests/parastari.Tests.vbproj -nologo -v q
     packages_dir=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
-    # A display of its own: Xvfb writes its number once it takes connections.
+    # A display of its own: Xvfb writes its number once it takes connections. Without -noreset it
+    # resets when its first client leaves, and Mono's forms then at times find no display.
     display_file=$(mktemp)
-    Xvfb -displayfd 3 -screen 0 1280x1024x24 -nolisten tcp 3>"$display_file" 2>/dev/null &
+    Xvfb -displayfd 3 -noreset -screen 0 1280x1024x24 -nolisten tcp 3>"$display_file" 2>/dev/null &
     xvfb=$!
     trap 'kill $xvfb' EXIT
     until [ -s "$display_file" ]; do sleep 0.1; done
@@ -36,7 +37,7 @@ start)
     if [ -n "${DISPLAY:-}" ]; then
         mono src/bin/Debug/net48/parastari.exe
     else
-        xvfb-run -a mono src/bin/Debug/net48/parastari.exe
+        xvfb-run -a -s "-screen 0 1280x1024x24 -noreset" mono src/bin/Debug/net48/parastari.exe
     fi
     ;;
 esac
