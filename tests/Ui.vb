@@ -102,12 +102,9 @@ Module Ui
         Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(index).FormattedValue)).ToArray()
     End Function
 
-    ''' <summary>Runs SQL against the program's own database, with values as ? parameters in order.</summary>
-    Function Sql(ByVal text As String, ByVal ParamArray values() As Object) As Object
+    ''' <summary>Runs SQL against the program's own database and returns its first value.</summary>
+    Function Sql(ByVal text As String) As Object
         Using connection As New MySqlConnection(parastari.My.MySettings.Default.parastariConnectionString), command As New MySqlCommand(text, connection)
-            For Each value In values
-                command.Parameters.Add(New MySqlParameter With {.Value = value})
-            Next
             connection.Open()
             Return command.ExecuteScalar()
         End Using
