@@ -1,7 +1,8 @@
 #!/usr/bin/env bash
 # Readies this machine for parastari and then runs its tests (`bash run.sh test`) or starts it
 # (`bash run.sh start`): installs the Debian packages that are missing, starts MariaDB here, creates
-# the parastari database and its user from db/parastari.sql, and builds.
+# the database (parastari_test for the tests, parastari for the program) and its user from
+# db/parastari.sql, and builds.
 set -euo pipefail
 cd "$(dirname "$0")"
 packages="mono-devel libmono-system-windows-forms4.0-cil libmono-system-data4.0-cil xvfb xauth mariadb-server"
@@ -12,12 +13,15 @@ fi
 if ! mysqladmin ping >/dev/null 2>&1; then
     service mariadb start >/dev/null
 fi
-mysql <<'SQL'
-CREATE DATABASE IF NOT EXISTS parastari CHARACTER SET utf8mb4;
+# The program's database is parastari; the tests' own, parastari_test (tests/app.config).
+database=parastari
+[ "${1:-test}" = test ] && database=parastari_test
+mysql <<SQL
+CREATE DATABASE IF NOT EXISTS $database CHARACTER SET utf8mb4;
 CREATE USER IF NOT EXISTS 'parastari'@'localhost' IDENTIFIED BY 'parastari';
-GRANT ALL ON parastari.* TO 'parastari'@'localhost';
+GRANT ALL ON $database.* TO 'parastari'@'localhost';
 SQL
-mysql parastari < db/parastari.sql
+mysql $database < db/parastari.sql
 case "${1:-test}" in
 test)
     dotnet build tests/parastari.Tests.vbproj -nologo -v q

@@ -9,6 +9,16 @@ Imports MySqlConnector
 ''' </summary>
 Module Ui
 
+    ''' <summary>
+    ''' Points the program's connection-string setting at the tests' own database (tests/app.config)
+    ''' before any test reaches it: Mono's settings provider reads no connectionStrings, nor, in the
+    ''' test runner's domain, this assembly's configuration.
+    ''' </summary>
+    Sub New()
+        Dim name = "parastari.My.MySettings.parastariConnectionString"
+        parastari.My.MySettings.Default("parastariConnectionString") = System.Configuration.ConfigurationManager.ConnectionStrings(name).ConnectionString
+    End Sub
+
     Sub Run(ByVal steps As Action)
         Dim failure As ExceptionDispatchInfo = Nothing
         Dim thread As New Thread(Sub()
@@ -102,7 +112,7 @@ Module Ui
         Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(index).FormattedValue)).ToArray()
     End Function
 
-    ''' <summary>Runs SQL against the program's own database and returns its first value.</summary>
+    ''' <summary>Runs SQL against the tests' database and returns its first value.</summary>
     Function Sql(ByVal text As String) As Object
         Using connection As New MySqlConnection(parastari.My.MySettings.Default.parastariConnectionString), command As New MySqlCommand(text, connection)
             connection.Open()
