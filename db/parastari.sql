@@ -1,6 +1,9 @@
 -- parastari database (MariaDB): every table the typed DataSets name, with their columns and types,
--- and the rows the program cannot make itself: the version row and the first administrator.
+-- and the rows the program cannot make itself: the version row, the first administrator and the closed
+-- lists the forms offer (ward types, employment types, job categories).
 -- The README's setup command creates the database and its user, then loads this file.
+
+SET NAMES utf8mb4;
 
 CREATE TABLE IF NOT EXISTS ussr (
     nid VARCHAR(50),
@@ -156,3 +159,11 @@ CREATE TABLE IF NOT EXISTS bohran (
 INSERT INTO vers (ver, id) SELECT '1', 1 FROM DUAL WHERE NOT EXISTS (SELECT * FROM vers);
 INSERT INTO ussr (nid, n, ln, usr, pass, pid, hosp, partid) SELECT '0', 'admin', '', 'admin', 'admin', 'admin', 'admin', '' FROM DUAL
     WHERE NOT EXISTS (SELECT * FROM ussr);
+
+-- The closed lists that the forms offer and no form fills, each while its table is empty.
+INSERT INTO PARTTYP (PTYP) SELECT v FROM (SELECT 'داخلی' AS v UNION ALL SELECT 'جراحی' UNION ALL SELECT 'ویژه' UNION ALL SELECT 'اورژانس') AS l
+    WHERE NOT EXISTS (SELECT * FROM PARTTYP);
+INSERT INTO es (etyp) SELECT v FROM (SELECT 'رسمی' AS v UNION ALL SELECT 'پیمانی' UNION ALL SELECT 'قراردادی' UNION ALL SELECT 'طرحی') AS l
+    WHERE NOT EXISTS (SELECT * FROM es);
+INSERT INTO resh (rsh) SELECT v FROM (SELECT 'پرستاری' AS v UNION ALL SELECT 'مامایی' UNION ALL SELECT 'اتاق عمل' UNION ALL SELECT 'هوشبری') AS l
+    WHERE NOT EXISTS (SELECT * FROM resh);

@@ -55,6 +55,18 @@ Public Class StaffTests
         Assert.Equal(0L, Sql("SELECT COUNT(*) FROM person"))
     End Sub
 
+    <Fact>
+    Public Sub OnANewDatabaseTheSeededListsLetStaffBeRegistered()
+        Sql("DELETE FROM es")
+        Sql("DELETE FROM resh")
+        Sql(IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "parastari.sql")))
+        Ui.Run(Sub()
+                   Assert.Empty(LogIn("admin", "admin"))
+                   Assert.Equal({Sure, Saved}, Register("111", "Sara", DialogResult.Yes))
+               End Sub)
+        Assert.Equal("رسمی|پرستاری", Sql("SELECT CONCAT_WS('|', et, resh) FROM person"))
+    End Sub
+
     ''' <summary>The national ids the staff report lists for a user.</summary>
     Private Shared Function Report(ByVal usr As String, ByVal pass As String) As String()
         Dim listed As String() = Nothing
