@@ -74,9 +74,11 @@ Public Class addmdata
                     res = MsgBox("برای این ماه قبلا اطلاعات وارد شده ایا میخواهید جایگزین شود؟", MsgBoxStyle.YesNo + MsgBoxStyle.Question)
                     If res = 6 Then
                         ' Deleting this ward's rows for the year and month first leaves only the
-                        ' newly inserted row.
+                        ' newly inserted row; the figures are converted before, so one that is no
+                        ' number stops here with nothing deleted.
+                        Dim figures() As Decimal = {Convert.ToDecimal(tf.Text), Convert.ToDecimal(tm.Text), Convert.ToDecimal(zm.Text), Convert.ToDecimal(gm.Text), Convert.ToDecimal(pc.Text), Convert.ToDecimal(hpc.Text), Convert.ToDecimal(tsayer.Text), Convert.ToDecimal(tmoj.Text), Convert.ToDecimal(tsor.Text), Convert.ToDecimal(topr.Text), Convert.ToDecimal(tlaber.Text)}
                         PartdataTableAdapter.DeleteQuery(pid.Text, Convert.ToDecimal(y.Text), Convert.ToDecimal(m.Text))
-                        PartdataTableAdapter.Insert(pid.Text, Convert.ToDecimal(y.Text), Convert.ToDecimal(m.Text), Convert.ToDecimal(tf.Text), Convert.ToDecimal(tm.Text), Convert.ToDecimal(zm.Text), Convert.ToDecimal(gm.Text), Convert.ToDecimal(pc.Text), Convert.ToDecimal(hpc.Text), Convert.ToDecimal(tsayer.Text), Convert.ToDecimal(tmoj.Text), Convert.ToDecimal(tsor.Text), Convert.ToDecimal(topr.Text), Convert.ToDecimal(tlaber.Text), hn.Text)
+                        PartdataTableAdapter.Insert(pid.Text, Convert.ToDecimal(y.Text), Convert.ToDecimal(m.Text), figures(0), figures(1), figures(2), figures(3), figures(4), figures(5), figures(6), figures(7), figures(8), figures(9), figures(10), hn.Text)
                         MsgBox("اطلاعات جایگزین شد", MsgBoxStyle.Information, "ثبت داده")
                         Me.Close()
                         Me.PartdataTableAdapter.FillBypart(Me.DataSet3.partdata, pid.Text)

@@ -125,6 +125,7 @@ Partial Class addperson
         Me.Label17 = New System.Windows.Forms.Label()
         Me.hhn = New System.Windows.Forms.ComboBox()
         Me.HospitalBindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
+        Me.ReshBindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
         CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PartBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataSet2, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -144,6 +145,7 @@ Partial Class addperson
         CType(Me.PersonBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataSet8, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.HospitalBindingSource1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ReshBindingSource1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'DataGridView2
@@ -606,8 +608,8 @@ Partial Class addperson
         'ComboBox6
         '
         Me.ComboBox6.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
-        Me.ComboBox6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.ReshBindingSource, "rsh", True))
-        Me.ComboBox6.DataSource = Me.ReshBindingSource
+        Me.ComboBox6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.ReshBindingSource1, "rsh", True))
+        Me.ComboBox6.DataSource = Me.ReshBindingSource1
         Me.ComboBox6.DisplayMember = "rsh"
         Me.ComboBox6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox6.FormattingEnabled = True
@@ -1016,7 +1018,7 @@ Partial Class addperson
         'hhn
         '
         Me.hhn.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
-        Me.hhn.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.HospitalBindingSource, "hn", True))
+        Me.hhn.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.HospitalBindingSource1, "hn", True))
         Me.hhn.DataSource = Me.HospitalBindingSource1
         Me.hhn.DisplayMember = "hn"
         Me.hhn.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
@@ -1032,6 +1034,11 @@ Partial Class addperson
         '
         Me.HospitalBindingSource1.DataMember = "hospital"
         Me.HospitalBindingSource1.DataSource = Me.DataSet1
+        '
+        'ReshBindingSource1
+        '
+        Me.ReshBindingSource1.DataMember = "resh"
+        Me.ReshBindingSource1.DataSource = Me.DataSet4
         '
         'addperson
         '
@@ -1060,7 +1067,6 @@ Partial Class addperson
         CType(Me.PartBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataSet2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.HospitalBindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.HospitalBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox2.ResumeLayout(False)
@@ -1076,6 +1082,8 @@ Partial Class addperson
         CType(Me.DataGridView3, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PersonBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataSet8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.HospitalBindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ReshBindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -1182,4 +1190,5 @@ Partial Class addperson
     Friend WithEvents hhn As System.Windows.Forms.ComboBox
     Friend WithEvents Label17 As System.Windows.Forms.Label
     Friend WithEvents HospitalBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents ReshBindingSource1 As System.Windows.Forms.BindingSource
 End Class

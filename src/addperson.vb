@@ -65,14 +65,17 @@ Public Class addperson
                     Dim mye As Integer = MsgBox("برای این ماه قبلا اطلاعات وارد شده ایا میخواهید جایگزین شود؟", vbYesNo + vbQuestion)
                     If mye = vbYes Then
                         ' Delete runs before Insert so the new row takes the place of the old one
-                        ' for this nid and pid.
+                        ' for this nid and pid; ag and jm are converted first, so a value that is no
+                        ' number stops here with nothing deleted.
+                        Dim age As Decimal = Convert.ToDecimal(ag.Text), months As Decimal = Convert.ToDecimal(jm.Text)
                         Me.PersonTableAdapter.DeleteQuery(nid.Text, pid.Text)
-                        ' Arguments follow the person column order of the hidden grid; resh.Text
-                        ' fills both resh and jresh, stat gets "Active" and endw "-".
+                        ' Arguments follow the person column order of the hidden grid; ComboBox6
+                        ' (degree) fills resh and resh.Text (job category) jresh, stat gets
+                        ' "Active" and endw "-".
                         Me.PersonTableAdapter.Insert(nid.Text, n.Text, ln.Text, mob.Text, fn.Text, tt.Text, _
-                                                     sh.Text, md.Text, resh.Text, ta.Text, phon.Text, _
-                                                     pcod.Text, ad.Text, Convert.ToDecimal(ag.Text), _
-                                                     se.Text, et.Text, de.Text, Convert.ToDecimal(jm.Text), _
+                                                     sh.Text, md.Text, ComboBox6.Text, ta.Text, phon.Text, _
+                                                     pcod.Text, ad.Text, age, _
+                                                     se.Text, et.Text, de.Text, months, _
                                                      post.Text, resh.Text, pid.Text, "Active", "-", hn.Text)
                         MsgBox("اطلاعات ثبت شد", vbInformation, "ثبت داده")
                         Me.Close()
@@ -86,7 +89,7 @@ Public Class addperson
                     If myc = vbYes Then
 
                         PersonTableAdapter.Insert(nid.Text, n.Text, ln.Text, mob.Text, fn.Text, tt.Text, _
-                                                     sh.Text, md.Text, resh.Text, ta.Text, phon.Text, _
+                                                     sh.Text, md.Text, ComboBox6.Text, ta.Text, phon.Text, _
                                                      pcod.Text, ad.Text, Convert.ToDecimal(ag.Text), _
                                                      se.Text, et.Text, de.Text, Convert.ToDecimal(jm.Text), _
                                                      post.Text, resh.Text, pid.Text, "Active", "-", hn.Text)

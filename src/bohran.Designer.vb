@@ -72,7 +72,7 @@ Partial Class bohran
         Me.d.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.d.Font = New System.Drawing.Font("B Nazanin", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.d.FormattingEnabled = True
-        Me.d.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12"})
+        Me.d.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31"})
         Me.d.Location = New System.Drawing.Point(1, 148)
         Me.d.Margin = New System.Windows.Forms.Padding(2)
         Me.d.Name = "d"
@@ -89,7 +89,7 @@ Partial Class bohran
         Me.روز.Name = "روز"
         Me.روز.Size = New System.Drawing.Size(28, 28)
         Me.روز.TabIndex = 153
-        Me.روز.Text = "ماه"
+        Me.روز.Text = "روز"
         '
         'm
         '

@@ -10,11 +10,15 @@ End Sub
         msg = MsgBox("آیا مطمعن هستید؟", MsgBoxStyle.YesNo + MsgBoxStyle.Information)
         ' 6 means Yes was chosen.
         If msg = 6 Then
-            ' The text boxes follow the selected grid row through their bindings, so empty or
-            ' non-numeric date text throws here.
-            Me.ArbaeenTableAdapter.DeleteQuery(hn.Text, Convert.ToDecimal(y.Text), Convert.ToDecimal(m.Text), Convert.ToDecimal(d.Text))
-            MsgBox("حذف شد")
-            Me.Close()
+            Try
+                ' The text boxes follow the selected grid row through their bindings, so empty or
+                ' non-numeric date text (no row listed) throws here and the Catch warns.
+                Me.ArbaeenTableAdapter.DeleteQuery(hn.Text, Convert.ToDecimal(y.Text), Convert.ToDecimal(m.Text), Convert.ToDecimal(d.Text))
+                MsgBox("حذف شد")
+                Me.Close()
+            Catch ex As Exception
+                MsgBox("در ورود اطلاعات دقت نمایید", MsgBoxStyle.Critical, " توجه")
+            End Try
         End If
     End Sub
 End Class

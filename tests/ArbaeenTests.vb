@@ -69,6 +69,15 @@ Public Class ArbaeenTests
     End Function
 
     <Fact>
+    Public Sub DeletingWhenNoRecordIsListedWarns()
+        Ui.Run(Sub()
+                   Assert.Empty(LogIn("admin", "admin"))
+                   WithDialog(Of parastari.editarabaeen)(Sub() parastari.My.MyProject.Forms.MDIParent1.editarabaeenToolStripMenuItem.PerformClick(),
+                       Sub(form) Assert.Equal({"آیا مطمعن هستید؟", "در ورود اطلاعات دقت نمایید"}, Answering(Sub() form.Button1.PerformClick(), DialogResult.Yes)))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub DeletingTheSelectedRecordRemovesItOnYesOnly()
         Sql("INSERT INTO arbaeen (hn, y, m, d) VALUES ('Sina', 1403, 2, 10), ('Razi', 1403, 2, 11)")
         Assert.Equal({"آیا مطمعن هستید؟"}, Delete(DialogResult.No))

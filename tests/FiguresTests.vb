@@ -10,8 +10,8 @@ Public Class FiguresTests
         Sql("INSERT INTO part (pid, hn, pn, stat, ptyp) VALUES ('3', 'Razi', 'ER', 'Active', 'General'), ('5', 'Sina', 'ICU', 'Active', 'ICU'), ('6', 'Sina', 'Lab', 'Active', 'General')")
     End Sub
 
-    ''' <summary>Enters the figures of ward ICU of Sina for month 5 of 1402, every one the given text but tf.</summary>
-    Private Shared Function Enter(ByVal tf As String, ByVal others As String, ByVal ParamArray answers() As DialogResult) As List(Of String)
+    ''' <summary>Fills in the figures of ward ICU of Sina for month 5 of 1402, every one the given text but tf.</summary>
+    Private Shared Function Fill(ByVal tf As String, ByVal others As String) As parastari.addmdata
         Dim form = OpenChild(Of parastari.addmdata)(parastari.My.MyProject.Forms.MDIParent1.addmdataButton)
         Pick(form.DataGridView1, "Sina")
         Assert.Equal({"ICU", "Lab"}, Column(form.DataGridView2, 0))
@@ -22,6 +22,12 @@ Public Class FiguresTests
         For Each box In {form.tm, form.zm, form.gm, form.pc, form.hpc, form.tsayer, form.tmoj, form.tsor, form.topr, form.tlaber}
             box.Text = others
         Next
+        Return form
+    End Function
+
+    ''' <summary>Enters the figures Fill fills in.</summary>
+    Private Shared Function Enter(ByVal tf As String, ByVal others As String, ByVal ParamArray answers() As DialogResult) As List(Of String)
+        Dim form = Fill(tf, others)
         Return Answering(Sub() form.Button1.PerformClick(), answers)
     End Function
 
@@ -35,6 +41,18 @@ Public Class FiguresTests
                    Assert.Equal({Sure, "برای این ماه قبلا اطلاعات وارد شده ایا میخواهید جایگزین شود؟", "اطلاعات جایگزین شد"}, Enter("20", "2", DialogResult.Yes, DialogResult.Yes))
                End Sub)
         Assert.Equal("20", Sql("SELECT GROUP_CONCAT(tf) FROM partdata"))
+    End Sub
+
+    <Fact>
+    Public Sub ReplacingWithAnEmptyBedCountKeepsTheOldMonth()
+        Ui.Run(Sub()
+                   Assert.Empty(LogIn("admin", "admin"))
+                   Assert.Equal({Sure, "اطلاعات ثبت شد"}, Enter("10", "2", DialogResult.Yes))
+                   Dim form = Fill("20", "2")
+                   form.tsayer.Text = ""
+                   Assert.Equal({Sure, "برای این ماه قبلا اطلاعات وارد شده ایا میخواهید جایگزین شود؟", "در ورود اطلاعات دقت نمایید"}, Answering(Sub() form.Button1.PerformClick(), DialogResult.Yes, DialogResult.Yes))
+               End Sub)
+        Assert.Equal("10", Sql("SELECT GROUP_CONCAT(tf) FROM partdata"))
     End Sub
 
     <Fact>

@@ -42,7 +42,7 @@ Public Class HomecareAndCrisisTests
         Assert.Equal(0L, Sql("SELECT COUNT(*) FROM homecare"))
     End Sub
 
-    ''' <summary>Reports a crisis on 5/6/1403 from the main window's menu, as the administrator of Razi.</summary>
+    ''' <summary>Reports a crisis on 25/6/1403 from the main window's menu, as the administrator of Razi.</summary>
     Private Shared Function Crisis(ByVal rep As String) As List(Of String)
         Dim texts As List(Of String) = Nothing
         Ui.Run(Sub()
@@ -50,7 +50,7 @@ Public Class HomecareAndCrisisTests
                    WithDialog(Of parastari.bohran)(Sub() parastari.My.MyProject.Forms.MDIParent1.bohranToolStripMenuItem.PerformClick(),
                        Sub(form)
                            Assert.Equal({"Razi"}, Column(form.DataGridView1, 0))
-                           form.d.SelectedItem = "5"
+                           form.d.SelectedItem = "25"
                            form.m.SelectedItem = "6"
                            form.y.SelectedItem = "1403"
                            form.bmaj.Text = "fire"
@@ -65,7 +65,7 @@ Public Class HomecareAndCrisisTests
     <Fact>
     Public Sub ACrisisReportIsSavedWithTheUsersOwnHospital()
         Assert.Equal({"ثبت شد"}, Crisis("put out"))
-        Assert.Equal("fire|kitchen|put out|5|6|1403|Razi|Reza  Razavi", Sql("SELECT CONCAT_WS('|', bmaj, bmin, rep, d, m, y, hn, usr) FROM bohran"))
+        Assert.Equal("fire|kitchen|put out|25|6|1403|Razi|Reza  Razavi", Sql("SELECT CONCAT_WS('|', bmaj, bmin, rep, d, m, y, hn, usr) FROM bohran"))
     End Sub
 
     <Fact>

@@ -17,8 +17,8 @@ Public Class StaffTests
         Sql("INSERT INTO tt (ttyp) VALUES ('BSc')")
     End Sub
 
-    ''' <summary>Registers a staff member in ward ICU of Sina as the administrator of every hospital.</summary>
-    Private Shared Function Register(ByVal nid As String, ByVal n As String, ByVal ParamArray answers() As DialogResult) As List(Of String)
+    ''' <summary>Fills in a staff member in ward ICU of Sina as the administrator of every hospital.</summary>
+    Private Shared Function Fill(ByVal nid As String, ByVal n As String) As parastari.addperson
         Dim form = OpenChild(Of parastari.addperson)(parastari.My.MyProject.Forms.MDIParent1.addpersonButton)
         Pick(form.DataGridView1, "Sina")
         Assert.Equal({"ICU"}, Column(form.DataGridView2, 0))
@@ -31,6 +31,12 @@ Public Class StaffTests
         form.se.SelectedIndex = 1
         form.jm.Text = "12"
         form.ag.Text = "30"
+        Return form
+    End Function
+
+    ''' <summary>Registers the staff member Fill fills in.</summary>
+    Private Shared Function Register(ByVal nid As String, ByVal n As String, ByVal ParamArray answers() As DialogResult) As List(Of String)
+        Dim form = Fill(nid, n)
         Return Answering(Sub() form.Button1.PerformClick(), answers)
     End Function
 
@@ -44,6 +50,35 @@ Public Class StaffTests
                    Assert.Equal({"برای این ماه قبلا اطلاعات وارد شده ایا میخواهید جایگزین شود؟", Saved}, Register("111", "Zahra", DialogResult.Yes))
                End Sub)
         Assert.Equal("Zahra", Sql("SELECT GROUP_CONCAT(n) FROM person"))
+    End Sub
+
+    <Fact>
+    Public Sub ReplacingWithAnAgeThatIsNoNumberKeepsTheOldRow()
+        Ui.Run(Sub()
+                   Assert.Empty(LogIn("admin", "admin"))
+                   Assert.Equal({Sure, Saved}, Register("111", "Sara", DialogResult.Yes))
+                   Dim form = Fill("111", "Zahra")
+                   form.ag.Text = ""
+                   Assert.Equal({"برای این ماه قبلا اطلاعات وارد شده ایا میخواهید جایگزین شود؟", "در ورود اطلاعات دقت نمایید"}, Answering(Sub() form.Button1.PerformClick(), DialogResult.Yes))
+               End Sub)
+        Assert.Equal("Sara", Sql("SELECT GROUP_CONCAT(n) FROM person"))
+    End Sub
+
+    <Fact>
+    Public Sub TheOriginCentreTheDegreeAndTheJobCategoryAreEachChosenOnTheirOwn()
+        Sql("INSERT INTO resh (rsh) VALUES ('midwifery')")
+        Ui.Run(Sub()
+                   Assert.Empty(LogIn("admin", "admin"))
+                   Dim form = Fill("111", "Sara")
+                   For Each choice In {Tuple.Create(form.hhn, "Razi"), Tuple.Create(form.ComboBox6, "midwifery"), Tuple.Create(form.resh, "nursing")}
+                       choice.Item1.Focus()
+                       choice.Item1.SelectedIndex = choice.Item1.FindStringExact(choice.Item2)
+                   Next
+                   form.Button1.Focus()
+                   Assert.Equal({"Razi", "Sina"}, Column(form.DataGridView1, 0))
+                   Assert.Equal({Sure, Saved}, Answering(Sub() form.Button1.PerformClick(), DialogResult.Yes))
+               End Sub)
+        Assert.Equal("5|Sina|midwifery|nursing", Sql("SELECT CONCAT_WS('|', pid, hn, resh, jresh) FROM person"))
     End Sub
 
     <Fact>
