@@ -65,14 +65,13 @@ Public Class addmdata
                 Exit Sub
             End If
             r = MsgBox("آیا مطمعن هستید", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "ثبت اطلاعات")
-            ' 6 is the Yes result of MsgBox.
-            If r = 6 Then
+            If r = MsgBoxResult.Yes Then
                 rep = PartdataTableAdapter.chkforrepeat(pid.Text, Convert.ToDecimal(y.Text), Convert.ToDecimal(m.Text))
 
 
                 If rep > 0 Then
                     res = MsgBox("برای این ماه قبلا اطلاعات وارد شده ایا میخواهید جایگزین شود؟", MsgBoxStyle.YesNo + MsgBoxStyle.Question)
-                    If res = 6 Then
+                    If res = MsgBoxResult.Yes Then
                         ' Deleting this ward's rows for the year and month first leaves only the
                         ' newly inserted row; the figures are converted before, so one that is no
                         ' number stops here with nothing deleted.

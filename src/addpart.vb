@@ -3,7 +3,7 @@ Public Class addpart
 
     Private Sub addpart_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
         ' Runs however the form is closed, so the parent's group box always reappears.
-        MDIParent1.GroupBox1.Visible = 1
+        MDIParent1.GroupBox1.Visible = True
     End Sub
 
     Private Sub addpart_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -38,7 +38,7 @@ Public Class addpart
                 PartTableAdapter.Insert(up.ToString, hn.Text, pn.Text, stat.Text, PTYP.Text)
                 MsgBox("اطلاعات ثبت شد", MsgBoxStyle.Information, "ثبت داده")
                 Me.Close()
-                MDIParent1.GroupBox1.Visible = 1
+                MDIParent1.GroupBox1.Visible = True
             End If
         Catch ex As Exception
             ' Any failure, including in id generation, leaves the form open.
