@@ -52,10 +52,6 @@ Public Class addmdata
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
-        Dim r As Integer
-        Dim res As Integer
-        Dim rep As Integer
-
         Try
             ' Only these eight fields are required. The five bed counts used below are not checked
             ' here; an empty or non-numeric value makes Convert.ToDecimal throw, and the Catch
@@ -64,14 +60,9 @@ Public Class addmdata
                 MsgBox("لطفا اطلاعات را تکمیل کنید", MsgBoxStyle.Critical, "هشدار")
                 Exit Sub
             End If
-            r = MsgBox("آیا مطمعن هستید", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "ثبت اطلاعات")
-            If r = MsgBoxResult.Yes Then
-                rep = PartdataTableAdapter.chkforrepeat(pid.Text, Convert.ToDecimal(y.Text), Convert.ToDecimal(m.Text))
-
-
-                If rep > 0 Then
-                    res = MsgBox("برای این ماه قبلا اطلاعات وارد شده ایا میخواهید جایگزین شود؟", MsgBoxStyle.YesNo + MsgBoxStyle.Question)
-                    If res = MsgBoxResult.Yes Then
+            If MsgBox("آیا مطمعن هستید", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "ثبت اطلاعات") = MsgBoxResult.Yes Then
+                If PartdataTableAdapter.chkforrepeat(pid.Text, Convert.ToDecimal(y.Text), Convert.ToDecimal(m.Text)) > 0 Then
+                    If MsgBox("برای این ماه قبلا اطلاعات وارد شده ایا میخواهید جایگزین شود؟", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
                         ' Deleting this ward's rows for the year and month first leaves only the
                         ' newly inserted row; the figures are converted before, so one that is no
                         ' number stops here with nothing deleted.

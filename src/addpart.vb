@@ -29,13 +29,9 @@ Public Class addpart
                 Exit Sub
             End If
 
-            Dim chek As Int32
-            chek = MsgBox("آیا مطمعن هستید", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "ثبت اطلاعات")
-            If chek = MsgBoxResult.Yes Then
-                Dim up As Integer
-                up = PartTableAdapter.makeid
+            If MsgBox("آیا مطمعن هستید", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "ثبت اطلاعات") = MsgBoxResult.Yes Then
                 ' The ward type saved is the row selected in the ward-type grid.
-                PartTableAdapter.Insert(up.ToString, hn.Text, pn.Text, stat.Text, PTYP.Text)
+                PartTableAdapter.Insert(PartTableAdapter.makeid.ToString, hn.Text, pn.Text, stat.Text, PTYP.Text)
                 MsgBox("اطلاعات ثبت شد", MsgBoxStyle.Information, "ثبت داده")
                 Me.Close()
                 MDIParent1.GroupBox1.Visible = True
@@ -53,9 +49,7 @@ Public Class addpart
             Exit Sub
         End If
 
-        Dim chek As Int32
-        chek = MsgBox("آیا مطمعن هستید", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "ثبت اطلاعات")
-        If chek = MsgBoxResult.Yes Then
+        If MsgBox("آیا مطمعن هستید", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "ثبت اطلاعات") = MsgBoxResult.Yes Then
             ' Label4 follows the ward selected in the ward grid, so the selected ward of this
             ' hospital is the one updated.
             PartTableAdapter.updateStat("Deactive", hn.Text, Label4.Text)
@@ -70,9 +64,7 @@ Public Class addpart
             Exit Sub
         End If
 
-        Dim chek As Int32
-        chek = MsgBox("آیا مطمعن هستید", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "ثبت اطلاعات")
-        If chek = MsgBoxResult.Yes Then
+        If MsgBox("آیا مطمعن هستید", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "ثبت اطلاعات") = MsgBoxResult.Yes Then
             PartTableAdapter.updateStat("Active", hn.Text, Label4.Text)
             MsgBox("اطلاعات ثبت شد", MsgBoxStyle.Information, "ثبت داده")
             PartTableAdapter.FillByhospname(Me.DataSet2.part, hn.Text)

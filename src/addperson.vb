@@ -48,22 +48,18 @@ Public Class addperson
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
 
-            ' An empty ag or jm passes this check, but Convert.ToDecimal then throws and the catch
-            ' below shows its message with nothing inserted.
-            Dim chktext As Boolean = nid.Text = "" Or n.Text = "" _
+            ' An empty ag passes this check, but Convert.ToDecimal then throws and the catch below
+            ' shows its message with nothing inserted.
+            If nid.Text = "" Or n.Text = "" _
             Or ln.Text = "" Or mob.Text = "" _
-            Or fn.Text = "" Or se.Text = "" Or et.Text = "" Or jm.Text = ""
-            If chktext Then
+            Or fn.Text = "" Or se.Text = "" Or et.Text = "" Or jm.Text = "" Then
                 MsgBox("لطفا اطلاعات را تکمیل کنید", MsgBoxStyle.Critical, "هشدار")
             Else
-                Dim ch As Integer = Me.PersonTableAdapter.chkforentery(nid.Text, pid.Text)
-
                 ' A count above 0 (this nid is already in this ward) leads to the replace prompt;
                 ' 0 takes the plain insert path.
-                If ch > 0 Then
+                If Me.PersonTableAdapter.chkforentery(nid.Text, pid.Text) > 0 Then
 
-                    Dim mye As Integer = MsgBox("برای این ماه قبلا اطلاعات وارد شده ایا میخواهید جایگزین شود؟", vbYesNo + vbQuestion)
-                    If mye = vbYes Then
+                    If MsgBox("برای این ماه قبلا اطلاعات وارد شده ایا میخواهید جایگزین شود؟", vbYesNo + vbQuestion) = vbYes Then
                         ' Delete runs before Insert so the new row takes the place of the old one
                         ' for this nid and pid; ag and jm are converted first, so a value that is no
                         ' number stops here with nothing deleted.
@@ -85,8 +81,7 @@ Public Class addperson
                     End If
                 Else
 
-                    Dim myc As Integer = MsgBox("آیا مطمعن هستید", vbYesNo + vbQuestion, "ثبت اطلاعات")
-                    If myc = vbYes Then
+                    If MsgBox("آیا مطمعن هستید", vbYesNo + vbQuestion, "ثبت اطلاعات") = vbYes Then
 
                         PersonTableAdapter.Insert(nid.Text, n.Text, ln.Text, mob.Text, fn.Text, tt.Text, _
                                                      sh.Text, md.Text, ComboBox6.Text, ta.Text, phon.Text, _

@@ -14,10 +14,8 @@ Public Class bohran
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim b As Boolean
-        b = d.Text = "" Or m.Text = "" Or y.Text = "" Or
-            bmaj.Text = "" Or bmin.Text = "" Or rep.Text = ""
-        If b Then
+        If d.Text = "" Or m.Text = "" Or y.Text = "" Or
+            bmaj.Text = "" Or bmin.Text = "" Or rep.Text = "" Then
             MsgBox(" در ورود اطلاعات دقت فرمایید")
         Else
             ' The date lists are drop-down only with numeric items, so these conversions succeed

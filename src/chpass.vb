@@ -11,8 +11,7 @@ Public Class chpass
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim lp As Integer = Me.UssrTableAdapter.chkuser(usr.Text, pass.Text)
-        If lp > 0 Then
+        If Me.UssrTableAdapter.chkuser(usr.Text, pass.Text) > 0 Then
             If p1.Text = p2.Text Then
                 Me.UssrTableAdapter.UpdateQuery(p1.Text, usr.Text, pass.Text)
                 MsgBox("با موفقیت تغییر یافت")

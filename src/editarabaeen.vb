@@ -6,9 +6,7 @@ Public Class editarabaeen
 End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim msg As Integer
-        msg = MsgBox("آیا مطمعن هستید؟", MsgBoxStyle.YesNo + MsgBoxStyle.Information)
-        If msg = MsgBoxResult.Yes Then
+        If MsgBox("آیا مطمعن هستید؟", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
             Try
                 ' The text boxes follow the selected grid row through their bindings, so empty or
                 ' non-numeric date text (no row listed) throws here and the Catch warns.

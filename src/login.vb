@@ -1,8 +1,7 @@
 Public Class login
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
-        Dim i As Integer = UssrTableAdapter.chkuser(UsernameTextBox.Text, PasswordTextBox.Text)
-        If i > 0 Then
+        If UssrTableAdapter.chkuser(UsernameTextBox.Text, PasswordTextBox.Text) > 0 Then
             If TextBox1.Text = "1" Then
                 UssrTableAdapter.FillByusr(DataSet9.ussr, UsernameTextBox.Text, PasswordTextBox.Text)
                 MDIParent1.Show()
